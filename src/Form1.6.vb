@@ -42,11 +42,11 @@ Partial Public Class Form1
         'Instalar los servicios
         Call claInstServZalvirio.Instalar_ServicioSierra()
 
-        'Path del servidor
-        mPathUrl = "http://" & mSvr
-
         'Instalar credenciales del servidor
         Call claInstSS.Instalar_PswSS()
+
+        'Path del servidor
+        mPathUrl = "http://" & mSvr
 
         'Path del servidor
         strPathSvrSql = "http://" & mPswUsr & ":" & mPswSft & "@" & mSvr
@@ -237,6 +237,17 @@ Partial Public Class Form1
             tbaPrincipal.Buttons(2).Enabled = False
             btnActTodo.Enabled = True
         End If
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        'Abrir el sitio de Sierra
+        Try
+            proLoc = New Process
+            proLoc.StartInfo.FileName = mPathUrl
+            proLoc.Start()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message.ToString, "Status", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
     End Sub
 
     Private Sub btn01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn01.Click
