@@ -577,6 +577,8 @@ Partial Public Class Form1
                 intKont.ToString & " actualizaciones", "Status...", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Else
+            'La negativa se registra con el sistema 31, el del vector de versiones (Leer_Versiones)
+            intSis = 31
             Call Asigna_Campos()
             strSta = "1"
 
