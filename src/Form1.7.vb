@@ -153,6 +153,8 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                     Restaura_Pos()
                 Case 2 To 32, 35 To 39
                     Try
+                        strFue = strSis(intSis)
+                        strDes = Microsoft.VisualBasic.Strings.Mid(strSis(intSis), 1, 6) & ".bak"
                         FileCopy(strDes, strFue)
                     Catch er As Exception
                     Finally
@@ -341,6 +343,8 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                     Restaura_Pos()
                 Case 2 To 32, 35 To 39
                     Try
+                        strFue = strSis(intSis)
+                        strDes = Microsoft.VisualBasic.Strings.Mid(strSis(intSis), 1, 6) & ".bak"
                         FileCopy(strDes, strFue)
                     Catch er As Exception
                     Finally
