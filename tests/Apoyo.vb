@@ -9,7 +9,7 @@ Public Module Apoyo
     Private Const Miembros As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
     Public Function Campo(ByVal obj As Object, ByVal nombre As String) As Object
-        Return obj.GetType().GetField(nombre, Miembros).GetValue(obj)
+        Return obj.GetType().GetField(nombre, Miembros Or BindingFlags.IgnoreCase).GetValue(obj)
     End Function
 
     Public Sub Fijar(ByVal obj As Object, ByVal nombre As String, ByVal valor As Object)
@@ -71,18 +71,20 @@ Public Module Apoyo
     Public Sub Paquete(ByVal msi As String, ByVal archivos As Dictionary(Of String, String))
         Dim exe As Byte() = File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Instalar.exe"))
         Directory.CreateDirectory(Path.GetDirectoryName(msi))
+        Dim zip As New MemoryStream
+        Using archivo As New ZipArchive(zip, ZipArchiveMode.Create, True)
+            For Each a As KeyValuePair(Of String, String) In archivos
+                Dim entrada As ZipArchiveEntry = archivo.CreateEntry(a.Key)
+                entrada.LastWriteTime = File.GetLastWriteTime(a.Value)
+                Using s As Stream = entrada.Open()
+                    Dim datos As Byte() = File.ReadAllBytes(a.Value)
+                    s.Write(datos, 0, datos.Length)
+                End Using
+            Next
+        End Using
         Using salida As New FileStream(msi, FileMode.Create)
             salida.Write(exe, 0, exe.Length)
-            Using zip As New ZipArchive(salida, ZipArchiveMode.Create, True)
-                For Each a As KeyValuePair(Of String, String) In archivos
-                    Dim entrada As ZipArchiveEntry = zip.CreateEntry(a.Key)
-                    entrada.LastWriteTime = File.GetLastWriteTime(a.Value)
-                    Using s As Stream = entrada.Open()
-                        Dim datos As Byte() = File.ReadAllBytes(a.Value)
-                        s.Write(datos, 0, datos.Length)
-                    End Using
-                Next
-            End Using
+            zip.WriteTo(salida)
             salida.Write(BitConverter.GetBytes(CLng(exe.Length)), 0, 8)
         End Using
     End Sub

@@ -67,4 +67,25 @@ Public Class ArranqueTests
         claValAut.Validar_Autorizaciones()
         Assert.Equal("1", mSta)
     End Sub
+
+    <Fact>
+    Public Sub PictureBox1_AbreElSitioOReportaLaFalla()
+        Dim f As New Form1
+        Dim pic As PictureBox = CType(Campo(f, "_PictureBox1"), PictureBox)
+        Dim clic As Action = Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pic, {EventArgs.Empty})
+        Dim strMarca As String = Path.Combine(e.Raiz, "sitio.txt")
+        mPathUrl = Path.Combine(e.Raiz, "sitio.sh")
+        File.WriteAllText(mPathUrl, "#!/bin/sh" & vbLf & "echo abierto > '" & strMarca & "'" & vbLf)
+        Process.Start("chmod", "+x """ & mPathUrl & """").WaitForExit()
+
+        Assert.Empty(Mensajes(clic))
+        For i As Integer = 1 To 50
+            If File.Exists(strMarca) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(File.Exists(strMarca))
+
+        mPathUrl = Path.Combine(e.Raiz, "no-existe")
+        Assert.Single(Mensajes(clic))
+    End Sub
 End Class
