@@ -46,6 +46,19 @@ Public Module Module1
     Public mCod As String
     Public mCve As String
 
+    ' Carpeta Program Files, como la toma Form1_Load
+    Public Function CarpetaProgramas() As String
+        Dim strPf As String
+
+        strPf = Environment.GetEnvironmentVariable("processor_architecture")
+        If strPf = "AMD64" Then
+            strPf = Environment.GetEnvironmentVariable("programfiles(x86)")
+        Else
+            strPf = Environment.GetEnvironmentVariable("programfiles")
+        End If
+        Return strPf
+    End Function
+
     ' Carpeta de licencias, en la unidad de SierraDocs
     Public modPathLics As String = Mid(CurDir(), 1, 2) & "\SierraLics"
 

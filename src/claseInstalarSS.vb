@@ -14,17 +14,10 @@ Public Class claseInstalarSS
     Private FuncCls As New EncDecMD5
 
     Public Sub Instalar_PswSS()
-        Dim strPf, strLinea As String
-
-        strPf = Environment.GetEnvironmentVariable("processor_architecture")
-        If strPf = "AMD64" Then
-            strPf = Environment.GetEnvironmentVariable("programfiles(x86)")
-        Else
-            strPf = Environment.GetEnvironmentVariable("programfiles")
-        End If
+        Dim strLinea As String
 
         Try
-            Using objStreamReader As New StreamReader(strPf & "\Utilerias Sierra\Utilerias de Base de Datos SQL\ss.dat")
+            Using objStreamReader As New StreamReader(CarpetaProgramas() & "\Utilerias Sierra\Utilerias de Base de Datos SQL\ss.dat")
                 strLinea = FuncCls.DecryptPassword(objStreamReader.ReadLine)
             End Using
             mSvr = Mid(strLinea, 1, 50).Trim
