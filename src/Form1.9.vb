@@ -622,7 +622,7 @@ Partial Public Class Form1
             Next
             objStreamReader.Close()
         Catch objErr As System.Exception
-            objStreamReader.Close()
+            If objStreamReader IsNot Nothing Then objStreamReader.Close()
         End Try
     End Sub
 

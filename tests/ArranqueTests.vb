@@ -22,6 +22,15 @@ Public Class ArranqueTests
     End Sub
 
     <Fact>
+    Public Sub LeerServidor_SinLicSvrKey_DejaElServidorVacio()
+        modSvrSql = "antes"
+
+        Llamar(New Form1, "Leer_servidor")
+
+        Assert.Equal("", modSvrSql)
+    End Sub
+
+    <Fact>
     Public Sub ValidarUtiKeyDoc_SinUtileriaDeLicencia_LoDiceYPideCerrar()
         File.Delete(strUtileria)
 
