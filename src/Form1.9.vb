@@ -759,7 +759,7 @@ Partial Public Class Form1
         Finally
             cmdSeg.Dispose()
             dapSeg.Dispose()
-            darSeg.Close()
+            If darSeg IsNot Nothing Then darSeg.Close()
             cnnBDSeg.Close()
             cnnBDSeg.Dispose()
         End Try

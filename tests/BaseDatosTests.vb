@@ -43,6 +43,17 @@ Public Class BaseDatosTests
     End Sub
 
     <Fact>
+    Public Sub LeerParametros_SinConexionConBDSeg_LoDiceYNoAutoriza()
+        modstrCnnBDSEG = e.Cadena("BDSeg", "otra")
+        modActSft = "1"
+
+        Dim textos As List(Of String) = Mensajes(Sub() Llamar(f, "Leer_Parametros"))
+
+        Assert.StartsWith("Este software no es compatible con la versión de Seguridad.", textos.Single())
+        Assert.Equal("0", modActSft)
+    End Sub
+
+    <Fact>
     Public Sub GrabarAct_GuardaElIntento()
         e.Sql("BDAut", "DELETE FROM AutAct")
         Fijar(f, "intSis", 5)
