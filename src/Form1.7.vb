@@ -88,10 +88,10 @@ Partial Public Class Form1
                         strDes = Microsoft.VisualBasic.Strings.Mid(strSis(intSis), 1, 6) & ".bak"
                     End If
                     FileCopy(strFue, strDes)
+                    Borrar_strFue()
                 Catch eB As Exception
                 Finally
                 End Try
-                Borrar_strFue()
             Case 33
                 Copia_Key()
             Case 34
@@ -278,10 +278,10 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                         strDes = Microsoft.VisualBasic.Strings.Mid(strSis(intSis), 1, 6) & ".bak"
                     End If
                     FileCopy(strFue, strDes)
+                    Borrar_strFue()
                 Catch eB As Exception
                 Finally
                 End Try
-                Borrar_strFue()
             Case 33
                 Copia_Key()
             Case 34

@@ -316,114 +316,114 @@ Partial Public Class Form1
         Try
             strFue = "ZalvirioPosN.exe"
             strDes = "ZalvirioPosN.bak"
-            ' Each executable is copied to .bak and then deleted, which leaves the folder ready
-            ' for the new files.
+            ' Each executable is copied to .bak and deleted only once the copy is made, which
+            ' leaves the folder ready for the new files.
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "CfgPos.exe"
             strDes = "CfgPos.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
     End Sub
     Private Sub Copia_Key()
         Try
             strFue = "ZalvirioKey.exe"
             strDes = "ZalvirioKey.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "AutKey.exe"
             strDes = "AutKey.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "AutRed.exe"
             strDes = "AutRed.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "GenKey.exe"
             strDes = "GenKey.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "InsLic.exe"
             strDes = "InsLic.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "LicsPc.exe"
             strDes = "LicsPc.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "NomSvr.exe"
             strDes = "NomSvr.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "NumKey.exe"
             strDes = "NumKey.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
     End Sub
     Private Sub Copia_Ibd()
         Try
             strFue = "ZalvirioIbd.exe"
             strDes = "ZalvirioIbd.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "CreVer.exe"
             strDes = "CreVer.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "ZalvirioBak.exe"
             strDes = "ZalvirioBak.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "ZalvirioTrf.exe"
             strDes = "ZalvirioTrf.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "ZalvirioWcm.exe"
             strDes = "ZalvirioWcm.bak"
             FileCopy(strFue, strDes)
+            Borrar_strFue()
         Catch ex As Exception
         End Try
-        Borrar_strFue()
         Try
             strFue = "TrfFtp.exe"
             strDes = "TrfFtp.bak"

@@ -199,16 +199,35 @@ Public Class ActualizacionTests
     End Sub
 
     <Fact>
-    Public Sub ActualizarTodo_SinInstaladorEnElServidor_RestauraElAnterior()
-        Programa(strRfc, "1.0.0.0", Fecha1)
+    Public Sub Actualizar_SinInstaladorEnElServidor_RestauraElAnterior()
         File.Delete(Path.Combine(e.Web, "AltaviaSoftware", "Facturación Rfc", "Instalar.msi"))
         Exhibir()
         Fijar(f, "intSis", 5)
 
-        Llamar(f, "Proceso_ActualizacionTodos")
+        For Each strProceso As String In {"Proceso_Actualizacion", "Proceso_ActualizacionTodos"}
+            Programa(strRfc, "1.0.0.0", Fecha1)
 
-        Assert.True(Campo(f, "bolErrTransf"))
-        Assert.Equal("1.0.0.0", FileVersionInfo.GetVersionInfo(strRfc).FileVersion)
-        Assert.Empty(Directory.GetFiles(Path.GetDirectoryName(strRfc), "*.bak"))
+            Mensajes(Sub() Llamar(f, strProceso))
+
+            Assert.True(Campo(f, "bolErrTransf"))
+            Assert.Equal("1.0.0.0", FileVersionInfo.GetVersionInfo(strRfc).FileVersion)
+            Assert.Empty(Directory.GetFiles(Path.GetDirectoryName(strRfc), "*.bak"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Actualizar_SinCopiaDeRespaldo_ConservaElPrograma()
+        Programa(strRfc, "1.0.0.0", Fecha1)
+        File.Delete(Path.Combine(e.Web, "AltaviaSoftware", "Facturación Rfc", "Instalar.msi"))
+        Fijar(f, "intSis", 5)
+
+        For Each strProceso As String In {"Proceso_Actualizacion", "Proceso_ActualizacionTodos"}
+            ' Un enlace roto con el nombre del respaldo (Zalvir.bak) hace fallar la copia.
+            Process.Start("ln", "-s no-existe/Zalvir.bak """ & Path.Combine(Path.GetDirectoryName(strRfc), "Zalvir.bak") & """").WaitForExit()
+
+            Mensajes(Sub() Llamar(f, strProceso))
+
+            Assert.Equal("1.0.0.0", FileVersionInfo.GetVersionInfo(strRfc).FileVersion)
+        Next
     End Sub
 End Class
