@@ -633,7 +633,7 @@ Partial Public Class Form1
         '   2 = Servicio arrancado.
         '   3 = El servicio no existe.
         '****************************************************
-        Dim srvcVerificador As ServiceProcess.ServiceController
+        Dim srvcVerificador As ServiceProcess.ServiceController = Nothing
         Try
             ' Creating the controller does not check that the service exists; the Status read
             ' below throws for an unknown name. Every exception, not only that one, is reported as
@@ -654,6 +654,7 @@ Partial Public Class Form1
             bolBan = False
             Return 3
         Finally
+            If srvcVerificador IsNot Nothing Then srvcVerificador.Dispose()
         End Try
     End Function
 
