@@ -114,6 +114,8 @@ Partial Public Class Form1
                 bolErrTransf = True
             Else
                 Leer_VersionPc()
+                strVerFecSS = Microsoft.VisualBasic.Strings.Mid(strVector, _
+                               (32 * (intSis - 1)) + 3, 10).Trim()
                 strVerNumSS = Microsoft.VisualBasic.Strings.Mid(strVector, _
                             (32 * (intSis - 1)) + 13, 20).Trim()
                 Leer_Dias()

@@ -47,10 +47,11 @@ Public Class ActualizacionTests
             If File.Exists(strPrg) Then File.Delete(strPrg)
         Next
 
-        ' vvSft.dat: 32 caracteres por sistema, la fecha en +3 y la versión en +13.
+        ' vvSft.dat: 32 caracteres por sistema, la fecha en +3 y la versión en +13. El sistema 34,
+        ' el último renglón que Exhibir lee, lleva otra fecha.
         Dim strVector As String = ""
         For intSis As Integer = 1 To 39
-            strVector &= Format(intSis, "00") & Fecha2.ToString("dd/MM/yyyy") & "2.0.0.0".PadRight(20)
+            strVector &= Format(intSis, "00") & If(intSis = 34, Fecha1, Fecha2).ToString("dd/MM/yyyy") & "2.0.0.0".PadRight(20)
         Next
         Directory.CreateDirectory(Path.Combine(e.Web, "AltaviaSoftware", "Administrador Altavia"))
         File.WriteAllText(Path.Combine(e.Web, "AltaviaSoftware", "Administrador Altavia", "vvSft.dat"), Cifrar(strVector))
