@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports ZipForge
+Imports ComponentAce.Compression.ZipForge
 Imports System.io
 Imports System.ServiceProcess
 

@@ -15,7 +15,6 @@ Imports System.Data
 Imports System.Data.Sql
 Imports System.Data.SqlClient
 Imports System.Runtime.InteropServices
-Imports ComponentAce.Compression.Libs.ZipLib
 Imports ComponentAce.Compression.ZipForge
 
 #End Region
