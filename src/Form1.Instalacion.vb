@@ -22,20 +22,6 @@ Imports ComponentAce.Compression.ZipForge
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Variables "
-    'Conexion con la BD-------------------------------------------'
-    'Archivos-------------------------------------------'
-    'Lee licencias-------------------------------------------'
-    'Archivos-------------------------------------------'
-    'Descomprime software--------------------------------------------'
-    'Verificadores-----------------------------------------'
-    'Procesos ocultos------------------------------------------------------------'
-    'Sistemas-----------------------------------------'
-    'Sistemas-----------------------------------------'
-    ' Variables de trabajo
-    'Msi
-#End Region
-
 #Region " Metodos"
     Private Sub Leer_Vsft()
         strVerSft = strPf & strPathSis(intSis) & "\" & strVsft
