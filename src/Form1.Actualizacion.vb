@@ -190,7 +190,7 @@ Partial Public Class Form1
         ' The authorization date is stored as eight digits with the year first, and the time part
         ' is dropped.
         strLic = "UPDATE AutAut SET AutAut_VerAut = " & PreparaStr(strVerAut) & _
-                     " ,AutAut_FecAut = " & PreparaStr(Format(datFecAut.Date, "yyyyMMdd").ToString()) & _
+                     " ,AutAut_FecAut = " & PreparaStr(Format(datFecAut.Date, "yyyyMMdd")) & _
                     " WHERE AutAut_Cve = " & PreparaStr(strCve)
 
         dapLic.InsertCommand = New SqlCommand(strLic, cnnBDAut)
@@ -232,20 +232,20 @@ Partial Public Class Form1
             datAct = Today.Date
         End Try
         ' Grabar_Act overwrites this value with a full timestamp before inserting.
-        strFecHoy = Format(datHoy, "yyyyMMdd").ToString()
+        strFecHoy = Format(datHoy, "yyyyMMdd")
 
         strCveCli = strClaveLicencia
         strLicPc = mLicAutPc
         strSftAct = strSft(intSis)
-        strFecAnt = Format(datAnt, "yyyyMMdd").ToString
-        strFecAct = Format(datAct, "yyyyMMdd").ToString
+        strFecAnt = Format(datAnt, "yyyyMMdd")
+        strFecAct = Format(datAct, "yyyyMMdd")
         intDia = intDias
 
     End Sub
     '_____________________________________________________________Graba_Act ALM
     Private Sub Grabar_Act()
         ' The timestamp uses a 12-hour clock with the AM/PM designator.
-        strFecHoy = Format(Now(), "yyyyMMdd hh:mm:ss tt").ToString
+        strFecHoy = Format(Now(), "yyyyMMdd hh:mm:ss tt")
         ' Removes the periods some cultures put in the AM/PM designator, so the stored text has
         ' the same shape on every machine.
         strFecHoy = Replace(strFecHoy, ".", "")

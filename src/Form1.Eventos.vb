@@ -246,7 +246,7 @@ Partial Public Class Form1
             proLoc.StartInfo.FileName = mPathUrl
             proLoc.Start()
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Status", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(ex.Message, "Status", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
@@ -907,7 +907,7 @@ Partial Public Class Form1
             My.Computer.Network.DownloadFile(strFue, strDes, mPswUsr, mPswSft, False, 5000, True, FileIO.UICancelOption.ThrowException)
             bolErrTransf = False
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
             bolErrTransf = True
         End Try
 

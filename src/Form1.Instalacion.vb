@@ -28,8 +28,7 @@ Partial Public Class Form1
         Try
             objStreamReader = New StreamReader(strVerSft)
             strLinea = objStreamReader.ReadLine
-            objDesencriptado = FuncCls.DecryptPassword(strLinea)
-            strLinea = objDesencriptado.ToString
+            strLinea = FuncCls.DecryptPassword(strLinea)
             strVerFecSS = Microsoft.VisualBasic.Strings.Mid(strLinea, 1, 10).Trim
             strVerNumSS = Microsoft.VisualBasic.Strings.Mid(strLinea, 11, 20).Trim
             objStreamReader.Close()
@@ -43,8 +42,7 @@ Partial Public Class Form1
         Try
             objStreamReader = New StreamReader(strVerSft)
             strLinea = objStreamReader.ReadLine
-            objDesencriptado = FuncCls.DecryptPassword(strLinea)
-            strLinea = objDesencriptado.ToString
+            strLinea = FuncCls.DecryptPassword(strLinea)
             strVector = strLinea
             objStreamReader.Close()
         Catch ex As Exception
@@ -376,7 +374,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             proProc.WaitForExit()
             proProc.Close()
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString & vbCr & strMensaje, "Status", _
+            MessageBox.Show(ex.Message & vbCr & strMensaje, "Status", _
 MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
