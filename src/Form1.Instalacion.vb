@@ -62,7 +62,7 @@ Partial Public Class Form1
         Select Case intSis
             Case 1
                 Copia_AutPos()
-            Case 2 To 32, 35 To 39
+            Case 2 To 32, 35 To intMaxSis
                 Try
                     strFue = strSis(intSis)
                     If intSis = 1 Then
@@ -136,7 +136,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             Select Case intSis
                 Case 1
                     Restaura_Pos()
-                Case 2 To 32, 35 To 39
+                Case 2 To 32, 35 To intMaxSis
                     Try
                         strFue = strSis(intSis)
                         strDes = Microsoft.VisualBasic.Strings.Mid(strSis(intSis), 1, 6) & ".bak"
@@ -153,7 +153,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Select Case intSis
             Case 1
                 Borrar_Pos()
-            Case 2 To 32, 35 To 39
+            Case 2 To 32, 35 To intMaxSis
                 Borrar_strDes()
             Case 33
                 Borrar_Key()
@@ -254,7 +254,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Select Case intSis
             Case 1
                 Copia_AutPos()
-            Case 2 To 32, 35 To 39
+            Case 2 To 32, 35 To intMaxSis
                 Try
                     strFue = strSis(intSis)
                     If intSis = 1 Then
@@ -326,7 +326,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             Select Case intSis
                 Case 1
                     Restaura_Pos()
-                Case 2 To 32, 35 To 39
+                Case 2 To 32, 35 To intMaxSis
                     Try
                         strFue = strSis(intSis)
                         strDes = Microsoft.VisualBasic.Strings.Mid(strSis(intSis), 1, 6) & ".bak"
@@ -345,7 +345,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             Case 1
                 Borrar_Pos()
 
-            Case 2 To 32, 35 To 39
+            Case 2 To 32, 35 To intMaxSis
                 Borrar_strDes()
             Case 33
                 Borrar_Key()
